@@ -162,15 +162,17 @@ Public Class MusicWizard
     End Sub
 
     ''' <summary>
-    ''' Returns the number after the last marker that lies before the caret, or defaultValue if
+    ''' Returns the number after the last marker that lies before the caret and begins a token (at
+    ''' the start of the text, or after a space or a line break), or defaultValue if
     ''' none. It reads at most two characters, so only one- or two-digit values are read; Math.Min
     ''' keeps the read inside the text. Example: "O:12 C:4" with the caret at the end gives 12.
     ''' </summary>
     Private Function Find_Value(ByVal value As String, ByVal defaultValue As Integer) As Integer
         Dim tempstring As String
         Dim index As Integer = 0
-        If CodeBox.Text.Substring(0, CodeBox.SelectionStart).Contains(value) Then
-            index = CodeBox.Text.Substring(0, CodeBox.SelectionStart).LastIndexOf(value) + value.Length
+        Dim beforecaret As String = " " & CodeBox.Text.Substring(0, CodeBox.SelectionStart).Replace(vbLf, " ")
+        If beforecaret.Contains(" " & value) Then
+            index = beforecaret.LastIndexOf(" " & value) + value.Length
             tempstring = CodeBox.Text.Substring(index, Math.Min(2, CodeBox.Text.Length - index))
             Return CInt(tempstring)
         Else
