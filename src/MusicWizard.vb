@@ -194,7 +194,7 @@ Public Class MusicWizard
         Dim Octave As Integer = Find_Value("O:", 4)
         For i = 0 To chord - 1
             newnote = ChordBox.Text.Substring(i, 1)
-            If notelib.Contains(newnote) Then
+            If notelib.Contains(" " + newnote + " ") Then
                 ' The catch covers a letter that is the last character, where there is no next
                 ' character to check for "#".
                 Try

@@ -139,7 +139,7 @@ Public Class MusicWizardTests
     End Sub
 
     <Fact>
-    Public Sub ChordWrapsOctavesEndsOnALetterAndSkipsOtherLetters()
+    Public Sub ChordWrapsOctavesEndsOnALetterAndSkipsOtherLettersAndSpaces()
         Find("ChordBox").Text = "AXC"
         Click("ChordButton")
         Assert.Equal("NON:A O:5 NON:C  s:1  NOFF:C O:4 NOFF:A  ", Code)
@@ -147,5 +147,9 @@ Public Class MusicWizardTests
         Find("ChordBox").Text = "GC#"
         Click("ChordButton")
         Assert.Equal("O:6 NON:G O:7 NON:C#  s:1  NOFF:C# O:6 NOFF:G ", Code)
+        Type("")
+        Find("ChordBox").Text = "C E G"
+        Click("ChordButton")
+        Assert.Equal("NON:C NON:E NON:G  s:1 NOFF:G NOFF:E NOFF:C  ", Code)
     End Sub
 End Class
