@@ -168,13 +168,11 @@ Public Class MusicWizard
     ''' keeps the read inside the text. Example: "O:12 C:4" with the caret at the end gives 12.
     ''' </summary>
     Private Function Find_Value(ByVal value As String, ByVal defaultValue As Integer) As Integer
-        Dim tempstring As String
         Dim index As Integer = 0
         Dim beforecaret As String = " " & CodeBox.Text.Substring(0, CodeBox.SelectionStart).Replace(vbLf, " ")
         If beforecaret.Contains(" " & value) Then
             index = beforecaret.LastIndexOf(" " & value) + value.Length
-            tempstring = CodeBox.Text.Substring(index, Math.Min(2, CodeBox.Text.Length - index))
-            Return CInt(tempstring)
+            Return CInt(CodeBox.Text.Substring(index, Math.Min(2, CodeBox.Text.Length - index)))
         Else
             Return defaultValue
         End If
