@@ -180,17 +180,16 @@ Public Class MusicWizard
 
     Private Sub ChordButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChordButton.Click
         Dim i As Integer = 0
-        Dim chord As Integer = ChordBox.Text.Length
+        Dim chordLength As Integer = ChordBox.Text.Length
         Dim IP As String = ""
         Dim OP As String = ""
-        Dim InputString As String = ""
         Dim newnote As String = " "
         Dim oldnote As String = " "
         ' Each note is surrounded by spaces, so IndexOf gives pitch order within an octave. The
         ' leading space is at index 0, below every note.
         Dim notelib As String = " C C# D D# E E# F F# G G# A A# B B# "
         Dim Octave As Integer = Find_Value("O:", 4)
-        For i = 0 To chord - 1
+        For i = 0 To chordLength - 1
             newnote = ChordBox.Text.Substring(i, 1)
             If notelib.Contains(" " + newnote + " ") Then
                 ' The catch covers a letter that is the last character, where there is no next
