@@ -4,6 +4,7 @@ Public Class MusicWizardTests
     Implements IDisposable
 
     Private ReadOnly Wizard As New MusicWizard
+    Private Shared ReadOnly LengthButtons As String() = {"NI003125", "NI00625", "NI0125", "NI025", "NI05", "NI1", "NI2", "NI4", "NI8", "NI16"}
 
     Public Sub New()
         Wizard.Show()
@@ -51,7 +52,7 @@ Public Class MusicWizardTests
                                     "TempoLabel", "SetTempo", "CodeBox"}
             Assert.True(Find(name).Visible, name)
         Next
-        For Each name As String In {"NI003125", "NI00625", "NI0125", "NI025", "NI05", "NI1", "NI2", "NI4", "NI8", "NI16"}
+        For Each name As String In LengthButtons
             Assert.Equal(New Drawing.Size(30, 60), CType(Find(name), Button).Image.Size)
         Next
     End Sub
@@ -59,7 +60,7 @@ Public Class MusicWizardTests
     <Fact>
     Public Sub LengthButtonsSetNoteLengthFromTheQuarterLength()
         Dim lengths As New List(Of String)
-        For Each name As String In {"NI003125", "NI00625", "NI0125", "NI025", "NI05", "NI1", "NI2", "NI4", "NI8", "NI16"}
+        For Each name As String In LengthButtons
             Click(name)
             lengths.Add(Find("NIValue").Text)
         Next
